@@ -1,8 +1,3 @@
-Imports System.ComponentModel
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Threading
-
 Public Class FormCalculTests
     ' Calls a control's own protected On... method, so that the form's Handles clauses run.
     Private Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
