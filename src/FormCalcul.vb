@@ -1,6 +1,6 @@
 Public Class FormCalcul
     Dim Separateur As String
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormCalcul_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Separateur = Application.CurrentCulture.NumberFormat.NumberDecimalSeparator
     End Sub
     Private Sub Text_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxPuissance.KeyPress, TextBoxMasse.KeyPress, TextBoxVitesse.KeyPress
@@ -16,7 +16,7 @@ Public Class FormCalcul
     ''' <summary>
     ''' KeyUp is used so the box text already holds the typed key.
     ''' </summary>
-    Private Sub Text_Keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPuissance.KeyUp, TextBoxMasse.KeyUp, TextBoxVitesse.KeyUp
+    Private Sub Text_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPuissance.KeyUp, TextBoxMasse.KeyUp, TextBoxVitesse.KeyUp
         If RadioButtonV.Checked = True Then             'calculV
             calculV()
         End If
